@@ -110,17 +110,18 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Public Sub NothingIsPublishedWithoutAPassingWindowOrWhileOff()
+    Public Sub StatusIsClearedWithoutAPassingWindowAndNothingIsPublishedWhileOff()
         Open()
         Form.ProcessName.Text = "no-such-process"
         Tick()
         Assert.Equal("no-such-process is not running", Form.Status.Text)
-        Assert.Empty(Published())
+        Assert.Equal({"Music off"}, Published())
         Form.ProcessName.Text = "sleep"
+        Tick()
         Form.Conditional.Text = Title & "x"
         Tick()
         Assert.Equal(Title, Form.Status.Text)
-        Assert.Empty(Published())
+        Assert.Equal({"Music off"}, Published())
         Form.Conditional.Text = ""
         Form.ActivityEnabled.Checked = False
         Tick()
